@@ -1,0 +1,3 @@
+Public NotInheritable Class Splash_las
+
+End Class
