@@ -3,7 +3,7 @@ Public Class F_K_gebouw
 
     Private Sub B_kies_gebouw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_kies_gebouw.Click
         'kies gebouw & vul velden in
-        Dim rij = F_activa.adgv.CurrentCell.RowIndex.ToString
+        Dim rij As Integer = F_activa.adgv.CurrentCell.RowIndex.ToString
         ' The asset's column 4 holds the linked building's id, and Load matches it against column
         ' 0 here.
         F_activa.adgv.CurrentRow.Cells(4).Value = DGV.CurrentRow.Cells(0).Value ' koppel nummer
@@ -24,7 +24,7 @@ Public Class F_K_gebouw
     ''' </summary>
     Private Sub DGV_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DGV.CellDoubleClick
 
-        Dim rij = F_activa.adgv.CurrentCell.RowIndex.ToString
+        Dim rij As Integer = F_activa.adgv.CurrentCell.RowIndex.ToString
         F_activa.adgv.CurrentRow.Cells(4).Value = DGV.CurrentRow.Cells(0).Value
         F_activa.adgv.CurrentRow.Cells(2).Value = DGV.CurrentRow.Cells(2).Value
         F_activa.adgv.CurrentCell = F_activa.adgv.Item(2, rij)
