@@ -81,7 +81,7 @@ Partial Class amenu
         Me.L_datalokatie.Dock = System.Windows.Forms.DockStyle.Top
         Me.L_datalokatie.Name = "L_datalokatie"
         Me.L_datalokatie.Padding = New System.Windows.Forms.Padding(4)
-        Me.L_datalokatie.Size = New System.Drawing.Size(640, 24)
+        Me.L_datalokatie.Size = New System.Drawing.Size(840, 24)
         Me.L_datalokatie.TabIndex = 1
         '
         'LB_activastaten
@@ -97,7 +97,7 @@ Partial Class amenu
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.WhiteSmoke
-        Me.ClientSize = New System.Drawing.Size(640, 400)
+        Me.ClientSize = New System.Drawing.Size(840, 400)
         Me.Controls.Add(Me.LB_activastaten)
         Me.Controls.Add(Me.L_datalokatie)
         Me.Controls.Add(Me.ToolStrip1)

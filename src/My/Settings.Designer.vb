@@ -19,48 +19,48 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
-        Public Property aantekening() As String
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property aantekening() As Boolean
             Get
-                Return CType(Me("aantekening"), String)
+                Return CType(Me("aantekening"), Boolean)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Boolean)
                 Me("aantekening") = value
             End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
-        Public Property document() As String
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property document() As Boolean
             Get
-                Return CType(Me("document"), String)
+                Return CType(Me("document"), Boolean)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Boolean)
                 Me("document") = value
             End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
-        Public Property kenmerk1() As String
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property kenmerk1() As Boolean
             Get
-                Return CType(Me("kenmerk1"), String)
+                Return CType(Me("kenmerk1"), Boolean)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Boolean)
                 Me("kenmerk1") = value
             End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
-         Global.System.Configuration.DefaultSettingValueAttribute("")> _
-        Public Property kenmerk2() As String
+         Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property kenmerk2() As Boolean
             Get
-                Return CType(Me("kenmerk2"), String)
+                Return CType(Me("kenmerk2"), Boolean)
             End Get
-            Set(ByVal value As String)
+            Set(ByVal value As Boolean)
                 Me("kenmerk2") = value
             End Set
         End Property
