@@ -8,6 +8,15 @@ Imports System.Runtime.CompilerServices
 Public Module Hulp
 
     ''' <summary>
+    ''' The program's default form instances (what its own code writes as F_activa, amenu, …).
+    ''' </summary>
+    Friend ReadOnly Property Formulieren As Global.mitaro.My.MyProject.MyForms
+        Get
+            Return Global.mitaro.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
     ''' Copies las.template (beside mitaro.exe) to a new temp folder as name.las and points
     ''' general's activapath, datapath and cnnString at it, as amenu's open path does.
     ''' </summary>
@@ -33,7 +42,9 @@ Public Module Hulp
         Dim t As New Timer With {.Interval = 50}
         AddHandler t.Tick, Sub()
                                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                   If f.Modal AndAlso f.Visible AndAlso Not gezien.Contains(f) Then
+                                   ' Mono shows a modal form before its Load ends; while a dialog opened in
+                                   ' that Load is up, the form is disabled, so it waits its turn.
+                                   If f.Modal AndAlso f.Visible AndAlso f.Enabled AndAlso Not gezien.Contains(f) Then
                                        gezien.Add(f)
                                        If antwoord IsNot Nothing Then antwoord(f)
                                        If f.Visible Then f.DialogResult = resultaat

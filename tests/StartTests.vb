@@ -10,10 +10,10 @@ Public Class StartTests
         cnnString = ""
         Dim rijen As Integer = -1
         Dim titel As String = ""
-        MetAntwoord(Sub() amenu.open_av(), DialogResult.OK,
+        MetAntwoord(Sub() Formulieren.amenu.open_av(), DialogResult.OK,
                     Sub(f)
                         If TypeOf f Is F_activa Then
-                            rijen = F_activa.adgv.RowCount
+                            rijen = Formulieren.F_activa.adgv.RowCount
                             titel = f.Text
                         End If
                     End Sub)
@@ -27,7 +27,7 @@ Public Class StartTests
     <Fact>
     Public Sub OpenAv_AfsluitenZonderOpslaanZetKopieTerug()
         Dim pad = NieuwRegister("klant")
-        MetAntwoord(Sub() amenu.open_av(), DialogResult.Abort,
+        MetAntwoord(Sub() Formulieren.amenu.open_av(), DialogResult.Abort,
                     Sub(f)
                         If TypeOf f Is F_activa Then ExecuteSQL("update naw set naam = 'gewijzigd' where id = 1")
                     End Sub)

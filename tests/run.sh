@@ -4,5 +4,8 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build -nologo -v q mitaro.Tests.vbproj
-runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-LANG=nl_NL.UTF-8 MONO_IOMAP=all xvfb-run -a mono "$runner" bin/Debug/net48/mitaro.Tests.dll -noshadow -parallel none "$@"
+# The runner is copied beside the tests, so that Application.StartupPath (where the program
+# looks for las.template and reports/) is the tests' output folder.
+cp "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* bin/Debug/net48/
+cd bin/Debug/net48
+LANG=nl_NL.UTF-8 MONO_IOMAP=all xvfb-run -a mono xunit.console.exe mitaro.Tests.dll -noshadow -parallel none "$@"
