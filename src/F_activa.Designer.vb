@@ -993,6 +993,7 @@ Partial Class F_activa
         '
         'nawdgv
         '
+        Me.nawdgv.AllowUserToAddRows = False
         Me.nawdgv.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.nawdgv.AutoGenerateColumns = False
         Me.nawdgv.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn2, Me.afsdatum, Me.vj_jaar, Me.commercieel})

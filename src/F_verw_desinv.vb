@@ -32,7 +32,7 @@ Public Class F_verw_desinv
       ' The loop count is fixed before any removal, and the first selected row is removed each
       ' time because indexes shift. Removal deletes the bound activa row, which is saved on
       ' closing.
-      DataGridView2.Rows.RemoveAt(DataGridView2.SelectedRows.Item(0).Index)
+      ActivaBindingSource.RemoveAt(DataGridView2.SelectedRows.Item(0).Index)
     Next
   End Sub
 
