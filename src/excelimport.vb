@@ -7,7 +7,7 @@ Imports System.Data.OleDb
 ''' </summary>
 Public Class excelimport
 
-    Private Sub BTavs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BTavs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTavs.Click
         ' change activa soort a0 a1 a2 a3
         Call wijzig_avs()
     End Sub
@@ -223,7 +223,7 @@ Public Class excelimport
         GC.Collect()
 
         ' Quit alone leaves the COM reference held; releasing it lets the Excel process end.
-        System.Runtime.InteropServices.Marshal.ReleaseComObject(objXL)
+        If System.Runtime.InteropServices.Marshal.IsComObject(objXL) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(objXL)
 
     End Sub
     ''' <summary>
