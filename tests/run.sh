@@ -8,4 +8,4 @@ dotnet build -nologo -v q mitaro.Tests.vbproj
 # looks for las.template and reports/) is the tests' output folder.
 cp "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net48/* bin/Debug/net48/
 cd bin/Debug/net48
-LANG=nl_NL.UTF-8 MONO_IOMAP=all xvfb-run -a mono xunit.console.exe mitaro.Tests.dll -noshadow -parallel none "$@"
+LANG=nl_NL.UTF-8 MONO_IOMAP=all timeout 1500 xvfb-run -a mono xunit.console.exe mitaro.Tests.dll -noshadow -parallel none "$@"
