@@ -14,10 +14,10 @@ Public Class editactiva
             str = str & ", gb_gw = '" & Txtavs.Text & "'"
             logfile("AvS", cTxtavs, Txtavs.Text)
             If cTxtavs = "1" And Txtavs.Text <> cTxtavs Then
-                executesql("update activa set gebouw = id where gebouw = " & cTxtkoppeling & "")
+                ExecuteSQL("update activa set gebouw = id where gebouw = " & cTxtkoppeling & "")
             End If
             If Txtavs.Text <> cTxtavs And cTxtavs = "2" Then
-                executesql("update activa set gebouw = id where id = " & F_activa.adgv.CurrentRow.Cells(0).Value.ToString() & "")
+                ExecuteSQL("update activa set gebouw = id where id = " & F_activa.adgv.CurrentRow.Cells(0).Value.ToString() & "")
             End If
         End If
         If cTxtdatinvest <> Txtdatinvest.Text Then 'cTxtdatinvest
@@ -141,7 +141,7 @@ Public Class editactiva
                     Exit Sub
                 End If
                 str = "update activa set " & Microsoft.VisualBasic.Right(str, Len(str) - 1)
-                executesql(str & " where id = " & F_activa.adgv.CurrentRow.Cells(0).Value.ToString() & "")
+                ExecuteSQL(str & " where id = " & F_activa.adgv.CurrentRow.Cells(0).Value.ToString() & "")
                 Me.DialogResult = DialogResult.OK
                 Me.Close()
                 Me.Dispose()
@@ -189,7 +189,7 @@ Public Class editactiva
     Private Sub logfile(ByVal veld As String, ByVal oud As String, ByVal nieuw As String)
         Dim hulp As String = Trim(F_activa.adgv.CurrentRow.Cells(3).Value.ToString())
         If Len(hulp) > 50 Then hulp = Microsoft.VisualBasic.Left(hulp, 50)
-        executesql("insert into log (activaid, activaoms, boekjaar, gebruiker, datum, veld, oud, nieuw) values (" & DBNum(F_activa.adgv.CurrentRow.Cells(0).Value.ToString) & " , " & DBText(hulp) _
+        ExecuteSQL("insert into log (activaid, activaoms, boekjaar, gebruiker, datum, veld, oud, nieuw) values (" & DBNum(F_activa.adgv.CurrentRow.Cells(0).Value.ToString) & " , " & DBText(hulp) _
                 & " , " & DBText(F_activa.nawdgv.CurrentRow.Cells(7).Value.ToString()) _
                 & " , " & DBText(My.User.Name.Substring(My.User.Name.ToString().LastIndexOf("\") + 1)) & " , " _
                 & DBText(Now()) & " , " & DBText(veld) & " , " & DBText(oud) & " , " & DBText(nieuw) & ")")
