@@ -11,7 +11,7 @@ Public Class FormTests
     ''' A fresh register for book year jaar with first book year boekjaar1 (vpb answered, so no
     ''' question opens), with the globals set as amenu's open path sets them.
     ''' </summary>
-    Private Shared Sub Register(jaar As String, boekjaar1 As String)
+    Friend Shared Sub Register(jaar As String, boekjaar1 As String)
         NieuwRegister("klant")
         ExecuteSQL("update NAW set naam = 'klant', jaar = '" & jaar & "', boekjaar1 = '" & boekjaar1 & "', afsdatum = '31-12-" & jaar & "', methode = 'aw-rw', vpb = 'N' where id = 1")
         extensie = ".las"
@@ -19,12 +19,12 @@ Public Class FormTests
     End Sub
 
     ''' <summary>An asset added by SQL; without gebouw it is linked to itself when F_activa loads.</summary>
-    Private Shared Sub Activum(gb_gw As String, groep As String, middel As String, datum As String, bedrag As Integer, Optional gebouw As String = "NULL")
+    Friend Shared Sub Activum(gb_gw As String, groep As String, middel As String, datum As String, bedrag As Integer, Optional gebouw As String = "NULL")
         ExecuteSQL("insert into activa (gb_gw, Groep, Middel, gebouw, Investering, Ingebruik, ingebruik_c, Aanschaf, Afschperc, syrinex_p_c, fc) " _
                    & "values ('" & gb_gw & "', '" & groep & "', '" & middel & "', " & gebouw & ", '" & datum & "', '" & datum & "', '" & datum & "', " & bedrag & ", 20, 20, 'f')")
     End Sub
 
-    Private Shared Function OpenFActiva() As F_activa
+    Friend Shared Function OpenFActiva() As F_activa
         Dim fa = Formulieren.F_activa
         fa.Show()
         Return fa
@@ -34,14 +34,14 @@ Public Class FormTests
     ''' Clicks a button of an open dialog; a message it shows (F_syrinex_dialog) is noted and
     ''' answered with OK. Dialogs opened from within an answer need their own answerer.
     ''' </summary>
-    Private Shared Sub Klik(knop As Button, meldingen As List(Of String))
+    Friend Shared Sub Klik(knop As Button, meldingen As List(Of String))
         MetAntwoord(Sub() knop.PerformClick(), DialogResult.OK,
                     Sub(f)
                         If TypeOf f Is F_syrinex_dialog Then meldingen.Add(CType(f, F_syrinex_dialog).label1.Text)
                     End Sub)
     End Sub
 
-    Private Shared Sub Sluit(fa As F_activa)
+    Friend Shared Sub Sluit(fa As F_activa)
         MetAntwoord(Sub() fa.Close())
     End Sub
 
