@@ -291,8 +291,9 @@ Module general
         boek = F_activa.adgv.Rows(counter).Cells(15).Value.ToString
 
         ' A start inside syrinex_datum's year forces the inclusive count of case "1", even for rows
-        ' whose cell 15 is "3". The depreciation functions zero such rows separately.
-        If vanaf_datum.year = syrinex_datum.Year Then
+        ' whose cell 15 is "3" (not "2": a disposal keeps its own count). The depreciation
+        ' functions zero such rows separately.
+        If vanaf_datum.year = syrinex_datum.Year And boek <> "2" Then
             boek = "1"
         End If
 
@@ -361,7 +362,7 @@ Module general
         End If
         boek = F_activa.adgv.Rows(counter).Cells(15).Value.ToString
 
-        If vanaf_datum.year = syrinex_datum.Year Then
+        If vanaf_datum.year = syrinex_datum.Year And boek <> "2" Then
             boek = "1"
         End If
 
