@@ -2,6 +2,7 @@ Public Class vpb_plichtig
 
     Private Sub bt_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bt_ok.Click
         ExecuteSQL("update naw set vpb = '" & If(RBvpbJA.Checked = True, "J", "N") & "' where id  = 1")
+        vpb = If(RBvpbJA.Checked = True, "J", "N")
         F_activa.TXTvpb.Text = "VPB plichtig: " & If(RBvpbJA.Checked = True, "Ja", "Nee")
         F_activa.TXTvpb.Refresh()
         Close()
