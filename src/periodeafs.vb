@@ -54,6 +54,7 @@ Public Class periodeafs
         ' Each run recalculates activa.syrinex and activa.syrinex_c. It must be saved with update_database
         ' before the select below, because that select reads the stored values.
         F_activa.afschrijvingen()
+        herstel_eigengebruik()
 
         PGB.PerformStep()
         PGB.Update()
@@ -83,6 +84,7 @@ Public Class periodeafs
         PGB.PerformStep()
         PGB.Update()
         F_activa.afschrijvingen()
+        herstel_eigengebruik()
         PGB.PerformStep()
         PGB.Update()
         F_activa.update_database()
@@ -112,6 +114,24 @@ Public Class periodeafs
         ' The Excel and Unit4 buttons read a, so they are enabled only after a has been filled.
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
 
+    End Sub
+
+    ''' <summary>
+    ''' Puts back the WOZ own use that F_activa.afschrijvingen() keeps in waarde_grond, as F_activa
+    ''' does after its own calculation.
+    ''' </summary>
+    Private Sub herstel_eigengebruik()
+        If syrinex_datum.Year >= 2019 And vpb = "J" Then
+            Using cnn As New OleDb.OleDbConnection(cnnString)
+                cnn.Open()
+                Dim cmd As New OleDb.OleDbCommand("update woz set eigengebruik = 'J' where waarde_grond = 1 and jaar = ?", cnn)
+                cmd.Parameters.AddWithValue("@jaar", F_activa.T_jaar.Text)
+                cmd.ExecuteNonQuery()
+                cmd.CommandText = "update woz set eigengebruik = 'N' where waarde_grond = 0 and jaar = ?"
+                cmd.ExecuteNonQuery()
+            End Using
+            F_activa.WozTableAdapter.Fill(F_activa.LasDataSet.Woz)
+        End If
     End Sub
 
     Private Sub BTexcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTexcel.Click
