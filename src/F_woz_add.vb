@@ -85,7 +85,7 @@ Public Class F_woz_add
 
         ' Waarde_grond is always stored as 0. Quotes in the text values are doubled, and the
         ' owner-use value is uppercased, so "j" is stored as "J".
-        ExecuteSQL("Insert into Woz (Middel, woz, jaar, eigengebruik, Waarde_grond) values (" & F_Woz.activa_id & ", " & Val(Txt_woz.Text) & ", '" & Replace(Txt_jaar.Text, "'", "''") & "', '" & Replace(UCase(ComboBox1.Text), "'", "''") & "', 0 )")
+        ExecuteSQL("Insert into Woz (Middel, woz, jaar, eigengebruik, Waarde_grond) values (" & F_Woz.activa_id & ", " & Str(CDbl(Txt_woz.Text)) & ", '" & Replace(Txt_jaar.Text, "'", "''") & "', '" & Replace(UCase(ComboBox1.Text), "'", "''") & "', 0 )")
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
 

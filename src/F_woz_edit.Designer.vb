@@ -136,7 +136,6 @@ Partial Class F_woz_edit
         Me.TB_toevoegen.AutoSize = True
         Me.TB_toevoegen.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
         Me.TB_toevoegen.BackColor = System.Drawing.Color.White
-        Me.TB_toevoegen.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.TB_toevoegen.ForeColor = System.Drawing.Color.Navy
         Me.TB_toevoegen.Image = My.Resources.Resources.ok
         Me.TB_toevoegen.Location = New System.Drawing.Point(177, 8)

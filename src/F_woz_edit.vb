@@ -48,12 +48,10 @@ Public Class F_woz_edit
         Close()
     End Sub
     Private Sub TB_toevoegen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_toevoegen.Click
+        If Not IsNumeric(Txt_woz.Text) Then Txt_woz.Focus() : Txt_woz.SelectAll() : Exit Sub
         F_Woz.wozdgv.CurrentRow.Cells(1).Value = Txt_woz.Text
         F_Woz.wozdgv.CurrentRow.Cells(2).Value = UCase(ComboBox1.Text)
-        ' Val reads only "." as the decimal mark, so a comma is swapped first: "1250,50" becomes
-        ' 1250.5. The grid cell was already given the unswapped text.
-        Txt_woz.Text = Replace(Txt_woz.Text, ",", ".")
-        ExecuteSQL("update Woz set woz = " & Str(Val(Txt_woz.Text)) & ", eigengebruik = '" & Replace(UCase(ComboBox1.Text), "'", "''") & "' " & " where id = " & F_Woz.wozdgv.CurrentRow.Cells(3).Value & "")
+        ExecuteSQL("update Woz set woz = " & Str(CDbl(Txt_woz.Text)) & ", eigengebruik = '" & Replace(UCase(ComboBox1.Text), "'", "''") & "' " & " where id = " & F_Woz.wozdgv.CurrentRow.Cells(3).Value & "")
         DialogResult = DialogResult.OK
         Close()
     End Sub
