@@ -17,10 +17,7 @@ Public Class FactuurAdd
         Me.ofd.Title = "Selecteer een document"
         Me.ofd.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         If Me.ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' For "C:\docs\a.pdf" ipos is 7 and the name is "a.pdf"; with no backslash ipos is -1
-            ' and the whole name is kept.
-            ipos = Me.ofd.FileName.LastIndexOf("\")
-            bestandsnaam = Me.ofd.FileName.Substring(ipos + 1)
+            bestandsnaam = IO.Path.GetFileName(Me.ofd.FileName)
             Me.TextBox2.Text = bestandsnaam
         End If
      End Sub

@@ -18,10 +18,7 @@ Public Class factuuredit
             .Title = "Selecteer een document"
             .InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
             If .ShowDialog() = DialogResult.OK Then
-                ' Keep only the part after the last backslash: "C:\docs\a.pdf" gives 7 and
-                ' "a.pdf". With no backslash, -1 keeps the whole name.
-                ipos = .FileName.LastIndexOf("\")
-                bestandsnaam = .FileName.Substring(ipos + 1)
+                bestandsnaam = IO.Path.GetFileName(.FileName)
 
 
                 TextBox2.Text = bestandsnaam
