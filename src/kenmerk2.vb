@@ -43,7 +43,7 @@ Public Class kenmerk2
 
 
     Private Sub init()
-        Label5.Text = Trim(F_activa.adgv.CurrentRow.Cells(3).Value.ToString) & " - " & F_activa.adgv.CurrentRow.Cells(32).Value.ToString
+        Label5.Text = Trim(F_activa.adgv.CurrentRow.Cells(3).Value.ToString) & " - " & F_activa.adgv.CurrentRow.Cells(33).Value.ToString
         TXTzoek.Text = ""
 
         Dim kDt As New DataTable
