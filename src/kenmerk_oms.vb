@@ -28,6 +28,8 @@ Public Class kenmerk_oms
         General.ExecuteSQL("update naw set kenmerk2 = '" & TXTk2nieuw.Text.Replace("'", "''") & "'")
         ' Updates the main screen's menus and grid headers directly, so they match without
         ' reloading.
+        kenmerk1label = TXTk1nieuw.Text
+        kenmerk2label = TXTk2nieuw.Text
         F_activa.Kenmerk1TSM.Text = TXTk1nieuw.Text
         F_activa.ME_kenmerk1.Text = "kenmerk1 --> " & TXTk1nieuw.Text
         F_activa.Kenmerk2TSM.Text = TXTk2nieuw.Text
