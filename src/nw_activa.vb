@@ -64,7 +64,7 @@ Public Class nw_activa
             F_inifile.ShowDialog()
         End If
         If My.Settings.datalokatie.ToString = "" Then
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Close))
             Exit Sub
         End If
         Me.TXTnaam.Focus()
