@@ -105,9 +105,9 @@ Partial Public Class F_activa
 
     Private Sub ME_RaadpleegVorigBoekjaar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ME_RaadpleegVorigBoekjaar.Click
         If vorig_boekjaar.ShowDialog() = DialogResult.OK Then
-            sluiten()
+            Close()
             activapath = vorig_boekjaar.Label2.Text
-            amenu.open_av()
+            amenu.BeginInvoke(New MethodInvoker(AddressOf amenu.open_av))
         End If
     End Sub
 

@@ -34,7 +34,7 @@ Public Class vorig_boekjaar
         Dim oldfiles As IO.FileInfo
 
         For Each oldfiles In oldactiva 'levert een array op. Maar dit is array van de hele partijen
-            ListBox1.Items.Add(oldfiles) 'array
+            ListBox1.Items.Add(oldfiles.Name) 'array
         Next
         ' The current year's file is always added last and always present, so a count above 1
         ' means archived years exist.
