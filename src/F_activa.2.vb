@@ -211,7 +211,7 @@ Partial Public Class F_activa
             Case 33
                 wijzkenmerk2()
             Case Else
-                TB_wijzig_activum.PerformClick()
+                If TB_wijzig_activum.Enabled Then TB_wijzig_activum.PerformClick()
         End Select
 
     End Sub

@@ -51,7 +51,7 @@ Partial Public Class F_activa
                         F_cum_syrinex_2007.ShowDialog()
                     End If
                 Else
-                    TB_wijzig_activum.PerformClick()
+                    If TB_wijzig_activum.Enabled Then TB_wijzig_activum.PerformClick()
                 End If
             Case Keys.Escape '    afsluiten zonder afschrijvingen door te rekenen
                 Me.Close()
