@@ -59,10 +59,13 @@ Public Class F_kolom
         Me.CBkenmerk1.Text = kenmerk1label
         Me.CBkenmerk2.Text = kenmerk2label
 
-        Me.cbaantekenig.Checked = My.Settings.aantekening
-        Me.CBdocumenten.Checked = My.Settings.document
-        Me.CBkenmerk1.Checked = My.Settings.kenmerk1
-        Me.CBkenmerk2.Checked = My.Settings.kenmerk2
+        ' Each box set here runs userkolom_changed, which writes all four settings from the boxes,
+        ' so the stored values are read before the first box is set.
+        Dim aant = My.Settings.aantekening, doc = My.Settings.document, kenm1 = My.Settings.kenmerk1, kenm2 = My.Settings.kenmerk2
+        Me.cbaantekenig.Checked = aant
+        Me.CBdocumenten.Checked = doc
+        Me.CBkenmerk1.Checked = kenm1
+        Me.CBkenmerk2.Checked = kenm2
 
         ' Only "J" or "N" selects a radio button; any other value leaves both unchecked.
         vpb = ExecuteSQLReturn("select vpb from naw where id = 1")

@@ -22,4 +22,33 @@ Public Class BoekjaarTests
         Assert.Equal(DialogResult.OK, antwoord)
         Assert.True(File.Exists(vj.Label2.Text), vj.Label2.Text)
     End Sub
+
+    ''' <summary>
+    ''' Opening Instellingen (F_kolom) shows the four stored column switches and keeps them, with
+    ''' their columns in F_activa.
+    ''' </summary>
+    <Fact>
+    Public Sub Instellingen_Openen_HoudtDeVierKolomInstellingen()
+        FormTests.Register("2024", "2023")
+        Dim ins = Global.mitaro.My.MySettings.Default
+        ins.aantekening = True
+        ins.document = True
+        ins.kenmerk1 = True
+        ins.kenmerk2 = True
+        Dim fa = FormTests.OpenFActiva()
+        Dim kolom = Formulieren.F_kolom
+        Try
+            MetAntwoord(Sub() kolom.ShowDialog(), DialogResult.Cancel)
+            Assert.True(kolom.CBdocumenten.Checked And kolom.CBkenmerk1.Checked And kolom.CBkenmerk2.Checked)
+            Assert.Equal({True, True, True, True}, {ins.aantekening, ins.document, ins.kenmerk1, ins.kenmerk2})
+            Assert.True(fa.colfactuur.Visible And fa.colkenmerk1.Visible And fa.colkenmerk2.Visible)
+        Finally
+            kolom.Dispose()
+            ins.aantekening = False
+            ins.document = False
+            ins.kenmerk1 = False
+            ins.kenmerk2 = False
+            FormTests.Sluit(fa)
+        End Try
+    End Sub
 End Class
