@@ -455,6 +455,7 @@ Partial Public Class F_activa
         If adgv.CurrentRow.Cells(7).Value <> 0 Then
             If F_Wijzig_item.ShowDialog = Windows.Forms.DialogResult.Cancel Then Return
             update_database()
+            findrow(By_id)
             newgb_gw = adgv.CurrentRow.Cells(1).Value.ToString
             ' When an asset stops being a building, its components are pointed back to themselves
             ' and its WOZ rows are removed.
