@@ -117,6 +117,7 @@ Partial Public Class F_activa
         Dim newgroep As Object
         wie_kiest = "wijzig_groep"
         F_w_groep.ShowDialog()
+        findrow(By_id)
         newgroep = adgv.CurrentRow.Cells(2).Value.ToString
         ' The new group is read back from the grid after the dialog edited the current row. A
         ' rename applies to every asset and ledger (grtbk) row with the old group, not only the
