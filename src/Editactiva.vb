@@ -96,9 +96,9 @@ Public Class editactiva
             str = str & ", ondergrond = " & Val(cCBwa) & ""
             logfile("willekeurige syrinex", F_activa.adgv.CurrentRow.Cells(27).Value.ToString, cCBwa)
         End If
-        If cCBherw <> F_activa.adgv.CurrentRow.Cells(16).Value.ToString Then 'cCBherw
+        If cCBherw <> F_activa.adgv.CurrentRow.Cells(25).Value.ToString Then 'cCBherw
             str = str & ", fc = '" & cCBherw & "'"
-            logfile("herwaardering", F_activa.adgv.CurrentRow.Cells(16).Value.ToString, cCBherw)
+            logfile("herwaardering", F_activa.adgv.CurrentRow.Cells(25).Value.ToString, cCBherw)
         End If
         If cTxtkoppeling <> Txtkoppeling.Text Then 'cTxtkoppeling
             If Txtavs.Text = "2" And Not (String.IsNullOrEmpty(Txtkoppeling.Text)) Then
@@ -418,7 +418,7 @@ Public Class editactiva
         ctxtrwfisc = txtrwfisc.Text
         ctxtrwcom = txtrwcom.Text
         cCBwa = F_activa.adgv.CurrentRow.Cells(27).Value.ToString
-        cCBherw = F_activa.adgv.CurrentRow.Cells(16).Value.ToString
+        cCBherw = F_activa.adgv.CurrentRow.Cells(25).Value.ToString
         cTxtkoppeling = Txtkoppeling.Text
         cTxtdatdes = Txtdatdes.Text
         cTxtbedragdes = Txtbedragdes.Text
