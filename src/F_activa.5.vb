@@ -506,7 +506,9 @@ Partial Public Class F_activa
         Dim newgb_gw As Object
         wie_kiest = "wijzig_item"
         If editactiva.ShowDialog = Windows.Forms.DialogResult.OK Then
-
+            ' editactiva writes by SQL: reload, so the edited asset's row shows what it wrote.
+            init_view()
+            findrow(By_id)
             newgb_gw = adgv.CurrentRow.Cells(1).Value.ToString
             If oldgb_gw = "1" And oldgb_gw <> newgb_gw Then
                 'verwijzing naar zichzelf
