@@ -275,7 +275,8 @@ Namespace lasDataSetTableAdapters
 
         ''' <summary>
         ''' Inserts the added rows, updates the changed ones and deletes the deleted ones, each by
-        ''' the table's key, and accepts each row once it is written.
+        ''' the table's key, and accepts each row once it is written. An update writes only the
+        ''' columns whose value changed in the row, so what the code wrote by SQL meanwhile stays.
         ''' </summary>
         Protected Function Bijwerken(ByVal dataTable As DataTable) As Integer
             Dim tabel As String = dataTable.TableName
@@ -300,9 +301,11 @@ Namespace lasDataSetTableAdapters
                                 cmd.Parameters.AddWithValue(veld, rij(veld))
                             Next
                         Case DataRowState.Modified
-                            cmd = New OleDbCommand("UPDATE " & tabel & " SET " & String.Join(", ", velden.Select(Function(v) v & " = ?")) _
+                            Dim gewijzigd() As String = velden.Where(Function(v) Not Object.Equals(rij(v), rij(v, DataRowVersion.Original))).ToArray()
+                            If gewijzigd.Length = 0 Then rij.AcceptChanges() : Continue For
+                            cmd = New OleDbCommand("UPDATE " & tabel & " SET " & String.Join(", ", gewijzigd.Select(Function(v) v & " = ?")) _
                                                    & " WHERE " & sleutel & " = ?", cnn)
-                            For Each veld As String In velden
+                            For Each veld As String In gewijzigd
                                 cmd.Parameters.AddWithValue(veld, rij(veld))
                             Next
                             cmd.Parameters.AddWithValue(sleutel, rij(sleutel, DataRowVersion.Original))
