@@ -38,7 +38,7 @@ Public Class BijzAfw_edit
         End If
     End Sub
 
-    Private Sub T_dd_ingebr_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub T_dd_ingebr_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles T_dd_ingebr.Validating
         If IsDate(T_dd_ingebr.Text) Then
             If Strings.Right(T_dd_ingebr.Text, 4) = F_activa.T_jaar.Text Then
                 T_dd_ingebr.BackColor = Color.White
