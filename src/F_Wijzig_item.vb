@@ -101,7 +101,7 @@ Public Class F_Wijzig_item
             Dim oud As String = cT_dd_ingebr_c
             If datum Is T_dd_invest Then oud = cT_dd_invest
             If datum Is T_dd_ingebr Then oud = cT_dd_ingebr
-            If datum.Text <> oud And Convert.ToDateTime(datum.Text).Year <> Val(F_activa.T_jaar.Text) Then
+            If Convert.ToDateTime(datum.Text) <> Convert.ToDateTime(oud) And Convert.ToDateTime(datum.Text).Year <> Val(F_activa.T_jaar.Text) Then
                 Return weiger(datum, "Foutieve datum", "Een gewijzigde datum moet in boekjaar " & F_activa.T_jaar.Text & " liggen")
             End If
         Next
