@@ -54,6 +54,12 @@ Public Class F_Add_item
     End Sub
 
     Private Sub K_wa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles K_wa.Click
+        ' WArekenhulp reckons from the in-use date: an empty one takes the investment date, as on Ok.
+        If String.IsNullOrEmpty(Trim(T_dd_ingebr.Text)) Then T_dd_ingebr.Text = T_dd_invest.Text
+        If Not IsDate(T_dd_ingebr.Text) Then
+            weiger(T_dd_ingebr, "Foutieve datum", "Geen of foutieve ingebruikdatum ingevoerd")
+            Return
+        End If
         WArekenhulp.ShowDialog()
     End Sub
 
