@@ -103,6 +103,7 @@ Public Class F_stand_bkjr
         ExecuteSQL("UPDATE NAW SET methode = '" + grondslag + "',jaar = '" + Replace(Txtboekjaar.Text, "'", "''") + "'")
 
         ExecuteSQL("UPDATE NAW SET boekjaar1 = '" + Replace(Txtboekjaar.Text, "'", "''") + "'")
+        F_activa.boekjaar1 = Txtboekjaar.Text
         ' For example, year 2015 stores '31-12-2015'.
         ExecuteSQL("UPDATE NAW SET afsdatum = '31-12-" + Replace(Txtboekjaar.Text, "'", "''") + "'")
 
