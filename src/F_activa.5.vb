@@ -117,6 +117,7 @@ Partial Public Class F_activa
         Dim newgroep As Object
         wie_kiest = "wijzig_groep"
         F_w_groep.ShowDialog()
+        findrow(By_id)
         newgroep = adgv.CurrentRow.Cells(2).Value.ToString
         ' The new group is read back from the grid after the dialog edited the current row. A
         ' rename applies to every asset and ledger (grtbk) row with the old group, not only the
@@ -455,6 +456,7 @@ Partial Public Class F_activa
         If adgv.CurrentRow.Cells(7).Value <> 0 Then
             If F_Wijzig_item.ShowDialog = Windows.Forms.DialogResult.Cancel Then Return
             update_database()
+            findrow(By_id)
             newgb_gw = adgv.CurrentRow.Cells(1).Value.ToString
             ' When an asset stops being a building, its components are pointed back to themselves
             ' and its WOZ rows are removed.
@@ -504,7 +506,9 @@ Partial Public Class F_activa
         Dim newgb_gw As Object
         wie_kiest = "wijzig_item"
         If editactiva.ShowDialog = Windows.Forms.DialogResult.OK Then
-
+            ' editactiva writes by SQL: reload, so the edited asset's row shows what it wrote.
+            init_view()
+            findrow(By_id)
             newgb_gw = adgv.CurrentRow.Cells(1).Value.ToString
             If oldgb_gw = "1" And oldgb_gw <> newgb_gw Then
                 'verwijzing naar zichzelf
