@@ -17,6 +17,7 @@ Public Class BijzAfw_edit
     End Sub
 
     Private Sub BijzAfw_edit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        TB_annuleer.CausesValidation = False
         Call init()
     End Sub
     Private Sub init()
