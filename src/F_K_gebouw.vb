@@ -80,7 +80,7 @@ Public Class F_K_gebouw
         If F_activa.adgv.CurrentRow.Cells(4).Value.ToString = F_activa.adgv.CurrentRow.Cells(0).Value.ToString Then
             ' An asset whose column 4 equals its own id counts as not linked.
             gebouw = "NIET GEKOPPELD"
-        ElseIf DGV.CurrentRow IsNot Nothing Then
+        ElseIf DGV.CurrentRow IsNot Nothing AndAlso DGV.CurrentRow.Cells(0).Value.ToString = gebouw.ToString Then
             gebouw = "nr " & gebouw & "   " & DGV.CurrentRow.Cells(1).Value.ToString
         End If
         Label2.Text = Trim(omschrijving) & " is gekoppeld aan:  " & Trim(gebouw)
