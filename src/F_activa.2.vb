@@ -4,6 +4,8 @@ Imports Microsoft.Office.Interop
 Partial Public Class F_activa
     Inherits System.Windows.Forms.Form
 
+    Private vetFont As System.Drawing.Font
+
     '############################################################
     '############################################################
     Private Sub F_activa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -310,6 +312,7 @@ Partial Public Class F_activa
             ME_cumafs2006.Enabled = False
             ME_CummulatieveAfschrijvingen.Enabled = False
             TBsplits.Enabled = False
+            N_verw_activa.Enabled = False
             TSMsleutel.Enabled = False
             TBnietopslaan.Enabled = False
         End If
@@ -383,7 +386,8 @@ Partial Public Class F_activa
         If e.ColumnIndex = adgv.Columns.Item(6).Index Then
             ' Bold marks a fiscal in-use date that differs from the investment date.
             If adgv.Rows(e.RowIndex).Cells(5).Value <> adgv.Rows(e.RowIndex).Cells(6).Value Then
-                e.CellStyle.Font = New System.Drawing.Font(e.CellStyle.Font, FontStyle.Bold)
+                If vetFont Is Nothing Then vetFont = New System.Drawing.Font(e.CellStyle.Font, FontStyle.Bold)
+                e.CellStyle.Font = vetFont
             End If
 
         End If
@@ -391,7 +395,8 @@ Partial Public Class F_activa
         ' Bold marks a commercial in-use date that differs from the investment date.
         If e.ColumnIndex = adgv.Columns.Item(29).Index Then
             If adgv.Rows(e.RowIndex).Cells(5).Value <> adgv.Rows(e.RowIndex).Cells(29).Value Then
-                e.CellStyle.Font = New System.Drawing.Font(e.CellStyle.Font, FontStyle.Bold)
+                If vetFont Is Nothing Then vetFont = New System.Drawing.Font(e.CellStyle.Font, FontStyle.Bold)
+                e.CellStyle.Font = vetFont
             End If
 
         End If
