@@ -231,8 +231,8 @@ Partial Public Class F_activa
         ' 2006. For example, aanschaf 10000, cum_syrinex 4000 and herinvres 1000 give 5000. Rows with
         ' filter '3' get 0.
         If T_afsdatum.Text = "31-12-2006" Then
-            ExecuteSQL("Update activa set bw31122006 = 0 where filter = '3' and (Dd_desinvest IS NULL) OR (RIGHT(Dd_desinvest, 4) >= '" + selectiejaar.Replace("'", "''") + "') OR (Dd_desinvest = '')")
-            ExecuteSQL("Update activa set bw31122006 = aanschaf - cum_syrinex - herinvres where filter <> '3' and (Dd_desinvest IS NULL) OR (RIGHT(Dd_desinvest, 4) >= '" + selectiejaar.Replace("'", "''") + "') OR (Dd_desinvest = '')")
+            ExecuteSQL("Update activa set bw31122006 = 0 where filter = '3' and ((Dd_desinvest IS NULL) OR (RIGHT(Dd_desinvest, 4) >= '" + selectiejaar.Replace("'", "''") + "') OR (Dd_desinvest = ''))")
+            ExecuteSQL("Update activa set bw31122006 = aanschaf - cum_syrinex - herinvres where filter <> '3' and ((Dd_desinvest IS NULL) OR (RIGHT(Dd_desinvest, 4) >= '" + selectiejaar.Replace("'", "''") + "') OR (Dd_desinvest = ''))")
             ActivaTableAdapter.SelectCommand(0).CommandText = "SELECT * FROM activa"
             ActivaTableAdapter.FillByWhere(LasDataSet.activa, "select * from activa where (Dd_desinvest IS NULL) OR (RIGHT(Dd_desinvest, 4) >= " & Val(selectiejaar) & ") OR (Dd_desinvest = '')")
             For x = 0 To adgv.Rows.Count - 1
@@ -306,18 +306,18 @@ Partial Public Class F_activa
                                     ' qualifies in 2019 and 2020 but not 2021. The outer check
                                     ' already limits the date to between 1-1-2016 and 1-1-2019.
                                     If syrinex_datum.Year = 2019 Or syrinex_datum.Year = 2020 Or syrinex_datum.Year = 2021 Then
-                                        If Convert.ToDateTime(adgv.Rows(x).Cells("Ingebruik").Value.ToString) > Convert.ToDateTime("1-1-2016") And _
+                                        If Convert.ToDateTime(adgv.Rows(x).Cells("Ingebruik").Value.ToString) >= Convert.ToDateTime("1-1-2016") And _
                                             Convert.ToDateTime(adgv.Rows(x).Cells("Ingebruik").Value.ToString) < Convert.ToDateTime("1-1-2019") Then
                                             Select Case syrinex_datum.Year
                                                 Case 2019
-                                                    If Convert.ToDateTime(adgv.Rows(x).Cells("Ingebruik").Value.ToString) > Convert.ToDateTime("1-1-2016") _
+                                                    If Convert.ToDateTime(adgv.Rows(x).Cells("Ingebruik").Value.ToString) >= Convert.ToDateTime("1-1-2016") _
                                                             And adgv.Rows(x).Cells("Ingebruik").Value.Year = "2016" _
                                                             Or adgv.Rows(x).Cells("Ingebruik").Value.Year = "2017" Or adgv.Rows(x).Cells("Ingebruik").Value.Year = "2018" Then
                                                         'Run routine 
                                                         ExecuteSQL("update woz set eigengebruik = 'J' where  jaar = '" & syrinex_datum.Year & "' and middel = " & adgv.Rows(x).Cells("id").Value.ToString & "")
                                                     End If
                                                 Case 2020
-                                                    If Convert.ToDateTime(adgv.Rows(x).Cells("Ingebruik").Value.ToString) > Convert.ToDateTime("1-1-2017") _
+                                                    If Convert.ToDateTime(adgv.Rows(x).Cells("Ingebruik").Value.ToString) >= Convert.ToDateTime("1-1-2017") _
                                                         And adgv.Rows(x).Cells("Ingebruik").Value.Year = "2017" _
                                                         Or adgv.Rows(x).Cells("Ingebruik").Value.Year = "2018" Then
                                                         'Run routine 
@@ -325,7 +325,7 @@ Partial Public Class F_activa
                                                     End If
 
                                                 Case 2021
-                                                    If Convert.ToDateTime(adgv.Rows(x).Cells("Ingebruik").Value.ToString) > Convert.ToDateTime("1-1-2018") _
+                                                    If Convert.ToDateTime(adgv.Rows(x).Cells("Ingebruik").Value.ToString) >= Convert.ToDateTime("1-1-2018") _
                                                         And adgv.Rows(x).Cells("Ingebruik").Value.Year = "2018" Then
                                                         'Run routine 
                                                         ExecuteSQL("update woz set eigengebruik = 'J' where  jaar = '" & syrinex_datum.Year & "' and middel = " & adgv.Rows(x).Cells("id").Value.ToString & "")
