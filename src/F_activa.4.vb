@@ -70,6 +70,10 @@ Partial Public Class F_activa
                                 If (adgv.Rows(i).Cells(10).Value + (adgv.Rows(i).Cells(11).Value)) = adgv.Rows(i).Cells(23).Value Then
                                     adgv.Rows(i).Cells(22).Value = 0
                                 End If
+
+                                If adgv.Rows(i).Cells(22).Value < 0 Then
+                                    adgv.Rows(i).Cells(22).Value = 0
+                                End If
                             End If
                         End If
                 End Select
@@ -364,10 +368,10 @@ Partial Public Class F_activa
             ME_StandaardBoekjaar.Enabled = True
         Else : ME_StandaardBoekjaar.Enabled = False
         End If
-        ME_CummulatieveAfschrijvingen.Enabled = True
+        ME_CummulatieveAfschrijvingen.Enabled = (extensie = ".las")
 
         ' Exact text match, so only the year 2007 enables this menu.
-        If nawdgv.Rows(0).Cells(7).Value.ToString = "2007" Then
+        If extensie = ".las" AndAlso nawdgv.Rows(0).Cells(7).Value.ToString = "2007" Then
             ME_cumafs2006.Enabled = True
         Else : ME_cumafs2006.Enabled = False
         End If
@@ -394,9 +398,9 @@ Partial Public Class F_activa
     Private Sub filter_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles invesah.TextChanged, Middelah.TextChanged, groepah.TextChanged
 
         Dim filteredit As String
-        ' The year filter applies only at exactly 4 characters, so a half-typed year adds no date
-        ' range.
-        If Len(invesah.Text) = 4 Then
+        ' The year filter applies only at exactly 4 characters without a period, so a half-typed
+        ' year adds no date range.
+        If Len(invesah.Text) = 4 AndAlso Not invesah.Text.Contains(".") Then
             filteredit = " and investering >= #1/1/" & invesah.Text & "# and investering <= #12/31/" & invesah.Text & "# "
         Else : filteredit = ""
         End If
