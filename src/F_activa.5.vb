@@ -191,8 +191,8 @@ Partial Public Class F_activa
                 ExecuteSQL("update activa set gebouw = id where gebouw = " & adgv.CurrentRow.Cells(4).Value & "") 'index = 4
             End If
             ' The id of the row above is kept so the selection lands there after the reload. For
-            ' the first two rows By_id keeps its earlier value.
-            If adgv.CurrentRow.Index > 1 Then
+            ' the first row By_id keeps its earlier value.
+            If adgv.CurrentRow.Index > 0 Then
                 By_id = adgv.Item(0, adgv.CurrentRow.Index - 1).Value
             End If
             ExecuteSQL("delete from activa where id = " & adgv.CurrentRow.Cells(0).Value & "") 'index = 0
@@ -498,6 +498,7 @@ Partial Public Class F_activa
     End Sub
 
     Private Sub wijzig_hisafs()
+        If adgv.RowCount = 0 Then Return
         By_id = adgv.CurrentRow.Cells(0).Value.ToString
         Dim oldgroep As Object = adgv.CurrentRow.Cells(2).Value.ToString
         Dim oldgebouw As Object = adgv.CurrentRow.Cells(4).Value.ToString
