@@ -156,8 +156,8 @@ Public Class F_las_syrinex
 			reportPath = Application.StartupPath & "\reports\com_afgeschreven.rpt"
 		End If
 
-		las_syrinex_rd.Load(reportPath)
-		las_syrinex_rd.SetDataSource(F_activa.LasDataSet)
+		CRviewer.ReportSource = Nothing
+		config_report()
 
 		Dim diskOpts As New DiskFileDestinationOptions
 
@@ -275,12 +275,16 @@ Public Class F_las_syrinex
 		dt = CreateDataTable("select gb_gw as AVS, fc, ondergrond as WA, groep, id, middel, investering, ingebruik, Aanschaf, " & _
 					  "Afschperc as perc_fisc,  syrinex_p_c as perc_com, Restwrd as rw_f, rw_c, cum_syrinex as cum_syrinex_f, cum_syrinex_c," & _
 					  " Herinvres, Dd_desinvest, Bedragdesinv, syrinex as syrinex_f, syrinex_c, (syrinex + cum_syrinex) as syrinex_tot_fisc, (syrinex_c + cum_syrinex_c) as syrinex_tot_com from activa " & _
-					  " where (filter = '0' or filter = '1' or filter = '2') and (Dd_desinvest IS NULL) OR (RIGHT(Dd_desinvest, 4) >= " & Val(F_activa.selectiejaar) + 1 & ") OR (Dd_desinvest = '')")
+					  " where (filter = '0' or filter = '1' or filter = '2') and ((Dd_desinvest IS NULL) OR (RIGHT(Dd_desinvest, 4) >= " & Val(F_activa.selectiejaar) + 1 & ") OR (Dd_desinvest = ''))")
 		Dim dt_rows As Integer = dt.Rows.Count
 
 		Dim range As String
 
-		Dim oXL As New Excel.Application
+		Dim oXL As Excel.Application = Nothing
+		Try
+			oXL = New Excel.Application
+		Catch ex As System.Runtime.InteropServices.COMException
+		End Try
 
 
 		If oXL Is Nothing Then
@@ -347,18 +351,18 @@ Public Class F_las_syrinex
 
 		' Subtotals go in the row right under the data. With 10 assets the formula lands in row 12
 		' and sums rows 2 to 11. Function 9 is a sum that skips rows hidden by the AutoFilter.
-		oSheet.range("I" + CStr(dt_rows + 2)).formula = "=subtotaal(9;I2:I" + CStr(dt_rows + 1) + ")"
-		oSheet.range("L" + CStr(dt_rows + 2)).formula = "=subtotaal(9;L2:L" + CStr(dt_rows + 1) + ")"
-		oSheet.range("M" + CStr(dt_rows + 2)).formula = "=subtotaal(9;M2:M" + CStr(dt_rows + 1) + ")"
-		oSheet.range("N" + CStr(dt_rows + 2)).formula = "=subtotaal(9;N2:N" + CStr(dt_rows + 1) + ")"
-		oSheet.range("O" + CStr(dt_rows + 2)).formula = "=subtotaal(9;O2:O" + CStr(dt_rows + 1) + ")"
-		oSheet.range("P" + CStr(dt_rows + 2)).formula = "=subtotaal(9;P2:P" + CStr(dt_rows + 1) + ")"
+		oSheet.range("I" + CStr(dt_rows + 2)).formula = "=SUBTOTAL(9,I2:I" + CStr(dt_rows + 1) + ")"
+		oSheet.range("L" + CStr(dt_rows + 2)).formula = "=SUBTOTAL(9,L2:L" + CStr(dt_rows + 1) + ")"
+		oSheet.range("M" + CStr(dt_rows + 2)).formula = "=SUBTOTAL(9,M2:M" + CStr(dt_rows + 1) + ")"
+		oSheet.range("N" + CStr(dt_rows + 2)).formula = "=SUBTOTAL(9,N2:N" + CStr(dt_rows + 1) + ")"
+		oSheet.range("O" + CStr(dt_rows + 2)).formula = "=SUBTOTAL(9,O2:O" + CStr(dt_rows + 1) + ")"
+		oSheet.range("P" + CStr(dt_rows + 2)).formula = "=SUBTOTAL(9,P2:P" + CStr(dt_rows + 1) + ")"
 
-		oSheet.range("R" + CStr(dt_rows + 2)).formula = "=subtotaal(9;R2:R" + CStr(dt_rows + 1) + ")"
-		oSheet.range("S" + CStr(dt_rows + 2)).formula = "=subtotaal(9;S2:S" + CStr(dt_rows + 1) + ")"
-		oSheet.range("T" + CStr(dt_rows + 2)).formula = "=subtotaal(9;T2:T" + CStr(dt_rows + 1) + ")"
-		oSheet.range("U" + CStr(dt_rows + 2)).formula = "=subtotaal(9;U2:U" + CStr(dt_rows + 1) + ")"
-		oSheet.range("V" + CStr(dt_rows + 2)).formula = "=subtotaal(9;V2:V" + CStr(dt_rows + 1) + ")"
+		oSheet.range("R" + CStr(dt_rows + 2)).formula = "=SUBTOTAL(9,R2:R" + CStr(dt_rows + 1) + ")"
+		oSheet.range("S" + CStr(dt_rows + 2)).formula = "=SUBTOTAL(9,S2:S" + CStr(dt_rows + 1) + ")"
+		oSheet.range("T" + CStr(dt_rows + 2)).formula = "=SUBTOTAL(9,T2:T" + CStr(dt_rows + 1) + ")"
+		oSheet.range("U" + CStr(dt_rows + 2)).formula = "=SUBTOTAL(9,U2:U" + CStr(dt_rows + 1) + ")"
+		oSheet.range("V" + CStr(dt_rows + 2)).formula = "=SUBTOTAL(9,V2:V" + CStr(dt_rows + 1) + ")"
 
 
 		' Only references are released here, and Quit is never called, so the visible workbook
