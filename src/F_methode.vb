@@ -53,6 +53,14 @@ Public Class F_methode
             ' Save settings file
             settingsDoc.Save(config.FilePath.Trim)
 
+            ' Drop the cached applicationSettings sections so the next read uses the saved file.
+            Dim appSettingsGroup As ConfigurationSectionGroup = config.SectionGroups("applicationSettings")
+            If appSettingsGroup IsNot Nothing Then
+                For Each section As ConfigurationSection In appSettingsGroup.Sections
+                    ConfigurationManager.RefreshSection(section.SectionInformation.SectionName)
+                Next
+            End If
+
         Catch excptn As Exception
             MsgBox(excptn.Message)
         End Try
