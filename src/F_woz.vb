@@ -70,7 +70,7 @@ Public Class F_Woz
         wozdgv.Columns(1).Width = 140
         wozdgv.Columns(2).Width = 88
         If wozdgv.Rows.Count > 0 Then
-            If wozdgv.RowCount = 0 Then
+            If wozdgv.RowCount > 0 Then
                 If wozdgv.Item(0, 0).Value >= boekjaar Then
                     TS_delwoz.Enabled = True
                 Else
