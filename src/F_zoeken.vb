@@ -47,7 +47,7 @@ Public Class F_zoeken
         Txt_zoek.SelectAll()
     End Sub
 
-    Private Sub LL_help_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LL_help_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LL_help.LinkClicked
 
         System.Windows.Forms.SendKeys.Send("{F1}")
 
