@@ -94,6 +94,7 @@ Public Class Factuur
         streamFile.Write(arrContent, 0, arrContent.Length)
         streamFile.Close()
 
+        Dim tmpWissen As Boolean = True
         Try
             Dim p As System.Diagnostics.Process
             Me.Cursor = Cursors.AppStarting
@@ -101,7 +102,11 @@ Public Class Factuur
             Me.Cursor = Cursors.Default
             ' Blocks until the viewer exits, so the temporary copy is deleted only after the
             ' document has been closed.
-            p.WaitForExit() ' Wait for process to end.
+            If p IsNot Nothing Then
+                p.WaitForExit() ' Wait for process to end.
+            Else
+                tmpWissen = False ' Opened by a running viewer; keep the temporary copy.
+            End If
             p = Nothing ' Release reference to exited process.
 
         Catch
@@ -111,7 +116,7 @@ Public Class Factuur
         myAdapter.Dispose()
         myBuilder.Dispose()
         'tmp verwijderen na openen
-        My.Computer.FileSystem.DeleteFile(dirTemp & "\" & DGV.CurrentRow.Cells(3).Value.ToString)
+        If tmpWissen Then My.Computer.FileSystem.DeleteFile(dirTemp & "\" & DGV.CurrentRow.Cells(3).Value.ToString)
     End Sub
     Private Sub deldoc()
         If DGV.RowCount > 0 Then
