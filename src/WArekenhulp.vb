@@ -67,7 +67,7 @@ Public Class WArekenhulp
         Else
             Me.BTbereken.Enabled = False
         End If
-        If IsNumeric(Me.TXTafs.Text) And Val(Me.TXTafs.Text) <= 20 Then
+        If IsNumeric(Me.TXTafs.Text) And Val(Me.TXTafs.Text) <= 20 And Me.BTbereken.Enabled Then
             Me.BTbereken.Enabled = True
         Else
             Me.BTbereken.Enabled = False
@@ -99,7 +99,7 @@ Public Class WArekenhulp
         rw = Replace(rw, ",", ".")
         '######### Bereken ##########
         grondslag = Val(aanschaf) - Val(rw) - Val(hir)
-        Me.TXTwabedrag.Text = (grondslag * Val(Me.TXTwa.Text)) / 100
+        Me.TXTwabedrag.Text = (grondslag * Val(Replace(Me.TXTwa.Text, ",", "."))) / 100
 
         ' Day-first date strings are parsed with the current culture; the inclusive count gives
         ' 365, or 366 in a leap year.
@@ -109,7 +109,7 @@ Public Class WArekenhulp
 
         ' Pro-rata normal depreciation, e.g. 10000 * 184 / 365 * 20 / 100 = 1008.22.
         Me.TXTafsbedrag.Text = grondslag * deeldagen / jaardagen * Val(Me.TXTafs.Text) / 100
-        Me.TXTtotaal.Text = ((grondslag * Val(Me.TXTwa.Text)) / 100) + grondslag * deeldagen / jaardagen * Val(Me.TXTafs.Text) / 100
+        Me.TXTtotaal.Text = ((grondslag * Val(Replace(Me.TXTwa.Text, ",", "."))) / 100) + grondslag * deeldagen / jaardagen * Val(Me.TXTafs.Text) / 100
         ' Val reads only a dot as decimal sign, so the shown total's comma is swapped first. A
         ' grondslag of 0 gives Infinity or NaN, not an error.
         Me.TXTberekendperc.Text = (Val(Replace(Me.TXTtotaal.Text, ",", ".")) * 100) / grondslag
