@@ -72,6 +72,8 @@ Public Class factuuredit
             bin = New BinaryReader(fil)
             Dim arrBinary As Byte()
             arrBinary = bin.ReadBytes(bin.BaseStream.Length)
+            bin.Close()
+            fil.Close()
 
 
             ds.Tables("edoc").Rows(0)("bestand") = arrBinary
