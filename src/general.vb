@@ -584,7 +584,13 @@ Module general
         ' Fill loads the column list even when the table has no rows.
         sSQL = "Select TOP 1 * from " & tblName
         dApt = New OleDbDataAdapter(sSQL, cnn)
-        dApt.Fill(MyTable)
+        Try
+            dApt.Fill(MyTable)
+        Catch
+            dApt.Dispose()
+            cnn.Dispose()
+            Throw
+        End Try
 
         'See if the requested field is not present in the list
         n = MyTable.Columns.IndexOf(fldName)
@@ -710,9 +716,12 @@ Module general
 
         adoCnn.Open()
 
-        Dim cmd As New OleDb.OleDbCommand(sqlText, adoCnn)
-        cmd.ExecuteNonQuery()
-        adoCnn.Close()
+        Try
+            Dim cmd As New OleDb.OleDbCommand(sqlText, adoCnn)
+            cmd.ExecuteNonQuery()
+        Finally
+            adoCnn.Close()
+        End Try
 
     End Sub
     Public Function ExecuteSQLReturn(ByVal sqlText As String) As String
@@ -724,6 +733,7 @@ Module general
             adoCnn.Open()
         Catch
             MsgBox(sqlText)
+            Throw
         End Try
 
         Dim cmd As New OleDb.OleDbCommand(sqlText, adoCnn)
@@ -742,6 +752,7 @@ Module general
         '//OleDb.OleDbSchemaGuid.Columns (list all the columns in the DB
         '//or OleDb.OleDbSchemaGuid.Tables (list all the tables in the DB)
         Dim adoTable As DataTable = adoConn.GetOleDbSchemaTable(OleDb.OleDbSchemaGuid.Columns, New Object() {Nothing, Nothing, tablename})
+        adoConn.Close()
 
         If adoTable.Rows.Count <> 0 Then
             Return True
@@ -776,66 +787,67 @@ Module general
 
         cnn = New OleDbConnection(cnnString)
         cnn.Open()
-
-        cmd = New OleDbCommand("Update activa set filter = '0' where filter IS NULL or filter = ''", cnn)
-        cmd.ExecuteNonQuery()
-
-        cmd = New OleDbCommand("Update activa set fc = 'f' where fc IS NULL or fc = ''", cnn)
-        cmd.ExecuteNonQuery()
-
-        cmd = New OleDbCommand("UPDATE activa set kenmerk1 = '0' where (kenmerk1 IS NULL or kenmerk1 = '')", cnn)
-        cmd.ExecuteNonQuery()
-
-        cmd = New OleDbCommand("UPDATE activa set kenmerk2 = '0' where (kenmerk2 IS NULL or kenmerk2 = '')", cnn)
-        cmd.ExecuteNonQuery()
-
-        ' Up to selection year 2005, afsperc_nw is cleared on every row.
-        If Val(F_activa.selectiejaar) + 1 <= 2006 Then
-            cmd = New OleDbCommand("Update activa set afsperc_nw = 0 ", cnn)
-            cmd.ExecuteNonQuery()
-        End If
-
-        For teller = 1 To 12
-
-            Select Case teller
-                Case 1
-                    veld = "syrinex"
-                Case 2
-                    veld = "syrinex_c"
-                Case 3
-                    veld = "woz_cor"
-                Case 4
-                    veld = "cum_syrinex"
-                Case 5
-                    veld = "cum_syrinex_c"
-                Case 6
-                    veld = "herinvres"
-                Case 7
-                    veld = "restwrd"
-                Case 8
-                    veld = "rw_c"
-                Case 9
-                    veld = "Afschperc"
-                Case 10
-                    veld = "syrinex_p_c"
-                Case 11
-                    veld = "ondergrond"
-                Case 12
-                    veld = "bw31122006"
-
-            End Select
-
-
-            cmd = New OleDbCommand("Update activa set " & veld & " = 0 where " & veld & " IS NULL ", cnn)
+        Try
+            cmd = New OleDbCommand("Update activa set filter = '0' where filter IS NULL or filter = ''", cnn)
             cmd.ExecuteNonQuery()
 
+            cmd = New OleDbCommand("Update activa set fc = 'f' where fc IS NULL or fc = ''", cnn)
+            cmd.ExecuteNonQuery()
 
-        Next
-        ' A row without gebouw points to its own id.
-        cmd = New OleDbCommand("Update activa set gebouw = id where gebouw IS NULL ", cnn)
-        cmd.ExecuteNonQuery()
+            cmd = New OleDbCommand("UPDATE activa set kenmerk1 = '0' where (kenmerk1 IS NULL or kenmerk1 = '')", cnn)
+            cmd.ExecuteNonQuery()
 
-        cnn.Close()
+            cmd = New OleDbCommand("UPDATE activa set kenmerk2 = '0' where (kenmerk2 IS NULL or kenmerk2 = '')", cnn)
+            cmd.ExecuteNonQuery()
+
+            ' Up to selection year 2005, afsperc_nw is cleared on every row.
+            If Val(F_activa.selectiejaar) + 1 <= 2006 Then
+                cmd = New OleDbCommand("Update activa set afsperc_nw = 0 ", cnn)
+                cmd.ExecuteNonQuery()
+            End If
+
+            For teller = 1 To 12
+
+                Select Case teller
+                    Case 1
+                        veld = "syrinex"
+                    Case 2
+                        veld = "syrinex_c"
+                    Case 3
+                        veld = "woz_cor"
+                    Case 4
+                        veld = "cum_syrinex"
+                    Case 5
+                        veld = "cum_syrinex_c"
+                    Case 6
+                        veld = "herinvres"
+                    Case 7
+                        veld = "restwrd"
+                    Case 8
+                        veld = "rw_c"
+                    Case 9
+                        veld = "Afschperc"
+                    Case 10
+                        veld = "syrinex_p_c"
+                    Case 11
+                        veld = "ondergrond"
+                    Case 12
+                        veld = "bw31122006"
+
+                End Select
+
+
+                cmd = New OleDbCommand("Update activa set " & veld & " = 0 where " & veld & " IS NULL ", cnn)
+                cmd.ExecuteNonQuery()
+
+
+            Next
+            ' A row without gebouw points to its own id.
+            cmd = New OleDbCommand("Update activa set gebouw = id where gebouw IS NULL ", cnn)
+            cmd.ExecuteNonQuery()
+        Finally
+            cnn.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Length of the year ending at einddatum. 29-02-2024 goes back to 28-02-2023, giving 366.
@@ -850,7 +862,7 @@ Module general
 
     End Function
     Public Function lees_nawveld(ByVal database As String, ByVal veld As String)
-        Dim reader As OleDbDataReader
+        Dim reader As OleDbDataReader = Nothing
         Dim sql As String
         Dim bedrag As String = ""
 
@@ -872,6 +884,9 @@ Module general
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Access Database", _
             MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            cnn.Close()
         End Try
         ' An empty value or a failed read falls back to My.Settings.methode.
         If String.IsNullOrEmpty(bedrag) = True Then
