@@ -204,51 +204,56 @@ Public Class SendEmail
             Dim email As String
             For Each email In strTo
                 'Create Mail message
-                Dim MAIL As New System.Net.Mail.MailMessage(New System.Net.Mail.MailAddress(strFrom.Trim()), New System.Net.Mail.MailAddress(email))
-                MAIL.BodyEncoding = System.Text.Encoding.Default
-                MAIL.Subject = strSubject.Trim()
-                MAIL.Body = strMessage.Trim() & ControlChars.CrLf
-                MAIL.Priority = System.Net.Mail.MailPriority.High
-                MAIL.IsBodyHtml = True
-                'Create Mail attachement
-                Dim file As String
-                For Each file In fileList
-                    Dim Attachment As System.Net.Mail.Attachment
-                    If file <> "" Then
-                        Attachment = New System.Net.Mail.Attachment(file)
-                        MAIL.Attachments.Add(Attachment)
-                    End If
-                Next
-                'Send SMTP mail
-                Dim SMTP As New System.Net.Mail.SmtpClient
-                SMTP.Host = My.Settings.mailserver.ToString
-                SMTP.Send(MAIL)
+                Using MAIL As New System.Net.Mail.MailMessage(New System.Net.Mail.MailAddress(strFrom.Trim()), New System.Net.Mail.MailAddress(email))
+                    MAIL.BodyEncoding = System.Text.Encoding.Default
+                    MAIL.Subject = strSubject.Trim()
+                    MAIL.Body = strMessage.Trim() & ControlChars.CrLf
+                    MAIL.Priority = System.Net.Mail.MailPriority.High
+                    MAIL.IsBodyHtml = True
+                    'Create Mail attachement
+                    Dim file As String
+                    For Each file In fileList
+                        Dim Attachment As System.Net.Mail.Attachment
+                        If file <> "" Then
+                            Attachment = New System.Net.Mail.Attachment(file)
+                            MAIL.Attachments.Add(Attachment)
+                        End If
+                    Next
+                    'Send SMTP mail
+                    Dim SMTP As New System.Net.Mail.SmtpClient
+                    SMTP.Host = My.Settings.mailserver.ToString
+                    SMTP.Send(MAIL)
+                End Using
             Next
         Catch Ex As Exception
+            Throw
         End Try
     End Sub
     Public Sub SendEmailMessage(ByVal strFrom As String, ByVal strTo As String, ByVal strSubject As String, ByVal strMessage As String, ByVal file As String)
         Try
             'Create Mail message
-            Dim MAIL As New System.Net.Mail.MailMessage(New System.Net.Mail.MailAddress(strFrom.Trim()), New System.Net.Mail.MailAddress(strTo))
-            MAIL.BodyEncoding = System.Text.Encoding.Default
-            MAIL.Subject = strSubject.Trim()
-            MAIL.Body = strMessage.Trim() & ControlChars.CrLf
-            MAIL.Priority = System.Net.Mail.MailPriority.Normal
-            MAIL.IsBodyHtml = True
+            Using MAIL As New System.Net.Mail.MailMessage(New System.Net.Mail.MailAddress(strFrom.Trim()), New System.Net.Mail.MailAddress(strTo))
+                MAIL.BodyEncoding = System.Text.Encoding.Default
+                MAIL.Subject = strSubject.Trim()
+                MAIL.Body = strMessage.Trim() & ControlChars.CrLf
+                MAIL.Priority = System.Net.Mail.MailPriority.Normal
+                MAIL.IsBodyHtml = True
 
-            'Create Mail attachement
-            If file <> "" Then
-                Dim Attachment As New System.Net.Mail.Attachment(file)
-                MAIL.Attachments.Add(Attachment)
-            End If
+                'Create Mail attachement
+                If file <> "" Then
+                    Dim Attachment As New System.Net.Mail.Attachment(file)
+                    MAIL.Attachments.Add(Attachment)
+                End If
 
-            'Send SMTP mail
-            Dim SMTP As New System.Net.Mail.SmtpClient
-            SMTP.Host = My.Settings.mailserver.ToString
-            SMTP.Send(MAIL)
+                'Send SMTP mail
+                Using SMTP As New System.Net.Mail.SmtpClient
+                    SMTP.Host = My.Settings.mailserver.ToString
+                    SMTP.Send(MAIL)
+                End Using
+            End Using
 
         Catch Ex As Exception
+            Throw
         End Try
     End Sub
 
