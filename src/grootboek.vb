@@ -47,18 +47,21 @@ Public Class grootboek
         ' "0".
         sql = "SELECT distinct groep from activa where (Dd_desinvest IS NULL) OR (RIGHT(Dd_desinvest, 4) >= '" + CStr(Val(F_activa.T_jaar.Text)) + "') OR (Dd_desinvest = '') order by groep "
         Dim cmd As OleDbCommand = New OleDbCommand(sql, cnn)
-        Dim dr As OleDbDataReader
+        Dim dr As OleDbDataReader = Nothing
 
-        cnn.Open()
-        dr = cmd.ExecuteReader
-        While dr.Read
-            id_ex = ExecuteSQLReturn("select id from grtbk where groep = '" + Replace(dr.GetString(0), "'", "''") + "'")
-            If String.IsNullOrEmpty(id_ex) Then
-                ExecuteSQL("INSERT into grtbk (groep) values  ('" + Replace(dr.GetString(0), "'", "''") + "')")
-            End If
-        End While
-        dr.Close()
-        cnn.Close()
+        Try
+            cnn.Open()
+            dr = cmd.ExecuteReader
+            While dr.Read
+                id_ex = ExecuteSQLReturn("select id from grtbk where groep = '" + Replace(dr.GetString(0), "'", "''") + "'")
+                If String.IsNullOrEmpty(id_ex) Then
+                    ExecuteSQL("INSERT into grtbk (groep) values  ('" + Replace(dr.GetString(0), "'", "''") + "')")
+                End If
+            End While
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            cnn.Close()
+        End Try
         cmd = Nothing
         cnn = Nothing
         dr = Nothing
