@@ -107,6 +107,6 @@ Public Class kenmerk1
     End Function
     Private Sub LL_help_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LL_help.LinkClicked
         ' This reuses the F1 handling in kdgv_KeyDown instead of opening the page here.
-        SendKeys.Send("{F1}")
+        kdgv_KeyDown(kdgv, New System.Windows.Forms.KeyEventArgs(Keys.F1))
     End Sub
 End Class
