@@ -18,7 +18,7 @@ Public Class nw_activa
                     MsgBox("Waarschijnlijk is er GEEN internetverbinding", MsgBoxStyle.Information, "website niet gevonden")
                 End Try
             Case Keys.Escape
-                TB_aanmaken.PerformClick()
+                TB_annuleren.PerformClick()
             Case Keys.Return
                 SendKeys.Send("{TAB}")
             Case Keys.Down
