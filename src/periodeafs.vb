@@ -65,7 +65,7 @@ Public Class periodeafs
         PGB.Update()
         ' This snapshot holds the cumulative amounts before the period. The left join keeps groups
         ' without a grtbk row; their account columns come back as DBNull.
-        dgv.DataSource = CreateDataTable("select activa.groep, sum(activa.syrinex) as afschrijvingen, sum(activa.syrinex_c) as com, grtbk.vw, grtbk.vwoms, grtbk.bal, grtbk.baloms from activa LEFT OUTER JOIN grtbk on activa.groep = grtbk.groep group by activa.groep, grtbk.vw, grtbk.vwoms, grtbk.bal, grtbk.baloms")
+        dgv.DataSource = CreateDataTable("select activa.groep, sum(activa.syrinex) as afschrijvingen, sum(activa.syrinex_c) as com, grtbk.vw, grtbk.vwoms, grtbk.bal, grtbk.baloms from activa LEFT OUTER JOIN grtbk on activa.groep = grtbk.groep group by activa.groep, grtbk.vw, grtbk.vwoms, grtbk.bal, grtbk.baloms order by activa.groep, grtbk.vw, grtbk.vwoms, grtbk.bal, grtbk.baloms")
 
         'bij nieuw boekjaar moeten alle afschrijvingen nul zijn.
         If DTPv.Value.Month = 1 And DTPv.Value.Day = 1 Then   'bij begin van het boekjaar.
@@ -94,7 +94,7 @@ Public Class periodeafs
         
         ' vul_array pairs these rows with dgv by row index only. Both queries must return the same
         ' groups in the same order, or amounts end up under the wrong group.
-        DGV1.DataSource = CreateDataTable("select activa.groep, sum(activa.syrinex) as afschrijvingen, sum(activa.syrinex_c) as com from activa group by activa.groep")
+        DGV1.DataSource = CreateDataTable("select activa.groep, sum(activa.syrinex) as afschrijvingen, sum(activa.syrinex_c) as com, grtbk.vw, grtbk.vwoms, grtbk.bal, grtbk.baloms from activa LEFT OUTER JOIN grtbk on activa.groep = grtbk.groep group by activa.groep, grtbk.vw, grtbk.vwoms, grtbk.bal, grtbk.baloms order by activa.groep, grtbk.vw, grtbk.vwoms, grtbk.bal, grtbk.baloms")
         ' Without this clear, pressing Start again would append every group a second time to the
         ' report and exports.
         If a.Count > 0 Then
@@ -137,7 +137,11 @@ Public Class periodeafs
     Private Sub BTexcel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTexcel.Click
 
         ' Fills one workbook with two sheets built from a: commercial amounts first, then fiscal.
-        Dim objExcel As Microsoft.Office.Interop.Excel.Application = New Microsoft.Office.Interop.Excel.ApplicationClass
+        Dim objExcel As Microsoft.Office.Interop.Excel.Application = Nothing
+        Try
+            objExcel = New Microsoft.Office.Interop.Excel.ApplicationClass
+        Catch ex As System.Runtime.InteropServices.COMException
+        End Try
         If objExcel Is Nothing Then
             MsgBox("Excel is blijkbaar niet geïnstalleerd op deze computer.", MsgBoxStyle.Critical)
             Return
