@@ -16,10 +16,11 @@ Public Class JetTests
     <Fact>
     Public Sub Right_OpTekstEnOpDatumEnTegenKaalGetal()
         RegisterMetDrieActiva()
-        ' Text against text (F_toets_bdmwaarde, F_activa.4): '2019' >= '2018', '' and '2017' not.
+        ' Text against text (F_toets_bdmwaarde, F_activa.BerekeningenEnWeergave): '2019' >= '2018',
+        ' '' and '2017' not.
         Assert.Equal("1", ExecuteSQLReturn("select count(id) from activa where RIGHT(Dd_desinvest, 4) >= '2018'"))
-        ' Against a bare number Jet compares numbers (F_activa.3's FillByWhere); as text any
-        ' value would be greater.
+        ' Against a bare number Jet compares numbers (F_activa.Afschrijvingen's FillByWhere); as
+        ' text any value would be greater.
         Assert.Equal("2", ExecuteSQLReturn("select count(id) from activa where (Dd_desinvest IS NULL) OR (RIGHT(Dd_desinvest, 4) >= 2018) OR (Dd_desinvest = '')"))
         Assert.Equal("0", ExecuteSQLReturn("select count(id) from activa where RIGHT(Dd_desinvest, 4) > 2019"))
         ' On a DATETIME column Jet takes the right of the day-first date text (ctrl_woz).
