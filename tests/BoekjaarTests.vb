@@ -51,4 +51,32 @@ Public Class BoekjaarTests
             FormTests.Sluit(fa)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' An archived year (klant.las2024) opens read-only: the cumulative depreciation menu is off
+    ''' (checked with no assets, where no row's CellEnter can turn it off), and an asset of the
+    ''' shown year cannot be deleted.
+    ''' </summary>
+    <Fact>
+    Public Sub Archief_AlleenLezen_GeenCumulatieveAfschrijvingenEnGeenVerwijderen()
+        FormTests.Register("2024", "2023")
+        File.Copy(activapath, activapath & "2024")
+        activapath &= "2024"
+        cnnString = "Provider=Microsoft.Jet.OleDb.4.0;data source=" & activapath & ""
+        extensie = ".las2024"
+        Try
+            Dim fa = FormTests.OpenFActiva()
+            Assert.False(fa.ME_CummulatieveAfschrijvingen.Enabled)
+            FormTests.Sluit(fa)
+
+            FormTests.Activum("0", "inventaris", "bureau", "01-03-2024", 1200)
+            fa = FormTests.OpenFActiva()
+            fa.adgv.CurrentCell = fa.adgv(3, 0)
+            Assert.Equal("bureau", fa.adgv.CurrentRow.Cells(3).Value)
+            Assert.False(fa.N_verw_activa.Enabled)
+            FormTests.Sluit(fa)
+        Finally
+            extensie = ".las"
+        End Try
+    End Sub
 End Class

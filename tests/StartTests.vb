@@ -33,4 +33,26 @@ Public Class StartTests
                     End Sub)
         Assert.NotEqual("gewijzigd", ExecuteSQLReturn("select naam from naw where id = 1"))
     End Sub
+
+    ''' <summary>
+    ''' Escape in the new-register dialog (nw_activa) cancels: the dialog closes without a register
+    ''' file, even with every field filled in.
+    ''' </summary>
+    <Fact>
+    Public Sub NieuweActivastaat_EscapeAnnuleert_MaaktGeenBestand()
+        Dim map = Path.GetDirectoryName(NieuwRegister())
+        mitaro.My.MySettings.Default.datalokatie = map
+        Dim uitkomst As DialogResult
+        MetAntwoord(Sub() uitkomst = Formulieren.nw_activa.ShowDialog(), DialogResult.OK,
+                    Sub(f)
+                        If Not TypeOf f Is nw_activa Then Return
+                        Dim n = CType(f, nw_activa)
+                        n.TXTnaam.Text = "Nieuwe klant"
+                        n.TXTbestand.Text = "nieuw"
+                        n.TXTboekjaar.Text = "2024"
+                        MetAntwoord(Sub() GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(n, {New KeyEventArgs(Keys.Escape)}))
+                    End Sub)
+        Assert.Equal(DialogResult.Cancel, uitkomst)
+        Assert.False(File.Exists(Path.Combine(map, "nieuw.las")))
+    End Sub
 End Class
