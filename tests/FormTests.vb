@@ -275,4 +275,48 @@ Public Class FormTests
                       "De datum desinvestering moet in boekjaar 2024 liggen"}, meldingen)
         Sluit(fa)
     End Sub
+
+    ''' <summary>
+    ''' Deleting the asset in row 1 selects the asset above it, also after an edit of another
+    ''' asset.
+    ''' </summary>
+    <Fact>
+    Public Sub Verwijderen_TweedeRij_SelecteertRijErboven()
+        Register("2024", "2023")
+        Activum("0", "inventaris", "bureau", "01-02-2024", 1200)
+        Activum("0", "inventaris", "kast", "01-03-2024", 800)
+        Activum("0", "inventaris", "stoel", "01-04-2024", 300)
+        Dim fa = OpenFActiva()
+        fa.adgv.CurrentCell = fa.adgv(3, 2)
+        MetAntwoord(Sub() fa.TB_wijzig_activum.PerformClick(), DialogResult.Cancel,
+                    Sub(f)
+                        If TypeOf f IsNot F_Wijzig_item Then Return
+                        CType(f, F_Wijzig_item).T_bedr_invest.Text = "350"
+                        CType(f, F_Wijzig_item).TB_toevoegen.PerformClick()
+                    End Sub)
+        Dim boven = fa.adgv(3, 0).Value
+        fa.adgv.CurrentCell = fa.adgv(3, 1)
+        MetAntwoord(Sub() fa.N_verw_activa.PerformClick())
+        Dim huidig = fa.adgv.CurrentRow.Cells(3).Value
+        Sluit(fa)
+        Assert.Equal("2", ExecuteSQLReturn("select count(*) from activa"))
+        Assert.Equal(boven, huidig)
+    End Sub
+
+    ''' <summary>
+    ''' A year filter of four characters with a period ("202.") adds no date range and keeps all
+    ''' rows.
+    ''' </summary>
+    <Fact>
+    Public Sub Jaarfilter_MetPunt_GeeftGeenFoutEnToontAlleRijen()
+        Register("2024", "2023")
+        Activum("0", "inventaris", "bureau", "01-02-2024", 1200)
+        Activum("0", "inventaris", "kast", "01-03-2024", 800)
+        Dim fa = OpenFActiva()
+        Dim fout = Record.Exception(Sub() fa.invesah.Text = "202.")
+        Dim rijen = fa.adgv.RowCount
+        Sluit(fa)
+        Assert.Null(fout)
+        Assert.Equal(2, rijen)
+    End Sub
 End Class
