@@ -109,7 +109,7 @@ Public Class editactiva
             End If
         End If
         If cTxtdatdes <> Txtdatdes.Text Then 'cTxtdatdes
-            str = str & ", Dd_desinvest = '" & Txtdatdes.Text & "'"
+            str = str & ", Dd_desinvest = " & IIf(String.IsNullOrEmpty(Txtdatdes.Text), "NULL", "'" & Txtdatdes.Text & "'")
             logfile("datum desinvestering", cTxtdatdes, Txtdatdes.Text)
         End If
         If cTxtbedragdes <> Txtbedragdes.Text Then 'cTxtbedragdes
@@ -125,21 +125,23 @@ Public Class editactiva
         Me.Dispose()
     End Sub
     Private Sub TB_toevoegen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TB_toevoegen.Click
-        Call bepaal_wijzigingen()
-        str = Trim(str)
-        If String.IsNullOrEmpty(str) Then
-            Me.Close()
-            Me.Dispose()
-        Else
-            If Me.ValidateChildren = True Then
-                If Convert.ToDateTime(Txtdatinvest.Text) > Convert.ToDateTime(Txtdatingebr.Text) Then
-                    F_syrinex_dialog.Text = "Foutieve datum"
-                    F_syrinex_dialog.label1.Text = "De ingebruikdatum moet groter of gelijk zijn aan de investeringsdatum"
-                    F_syrinex_dialog.TS_annuleren.Visible = False
-                    F_syrinex_dialog.TS_ok.Visible = True
-                    F_syrinex_dialog.ShowDialog()
-                    Exit Sub
-                End If
+        ' bepaal_wijzigingen writes the log and the building links itself, so it runs only once
+        ' every field and the date order are valid.
+        If Me.ValidateChildren = True Then
+            If Convert.ToDateTime(Txtdatinvest.Text) > Convert.ToDateTime(Txtdatingebr.Text) Then
+                F_syrinex_dialog.Text = "Foutieve datum"
+                F_syrinex_dialog.label1.Text = "De ingebruikdatum moet groter of gelijk zijn aan de investeringsdatum"
+                F_syrinex_dialog.TS_annuleren.Visible = False
+                F_syrinex_dialog.TS_ok.Visible = True
+                F_syrinex_dialog.ShowDialog()
+                Exit Sub
+            End If
+            Call bepaal_wijzigingen()
+            str = Trim(str)
+            If String.IsNullOrEmpty(str) Then
+                Me.Close()
+                Me.Dispose()
+            Else
                 str = "update activa set " & Microsoft.VisualBasic.Right(str, Len(str) - 1)
                 ExecuteSQL(str & " where id = " & F_activa.adgv.CurrentRow.Cells(0).Value.ToString() & "")
                 Me.DialogResult = DialogResult.OK

@@ -199,7 +199,8 @@ Public Class excelimport
 
     ''' <summary>
     ''' Range and Cells act on the active sheet of the opened workbook. Columns A to O are sorted
-    ''' ascending on column N, and the workbook is saved over the file on disk before it is read.
+    ''' ascending on column N below the title row, and the workbook is saved over the file on disk
+    ''' before it is read.
     ''' </summary>
     Private Sub sorteer_excel()
 
@@ -214,7 +215,7 @@ Public Class excelimport
 
             KoloomG = .Cells(1, 14)
 
-            .Range("$A:$O").Sort(key1:=KoloomG, order1:=Excel.XlSortOrder.xlAscending)
+            .Range("$A:$O").Sort(key1:=KoloomG, order1:=Excel.XlSortOrder.xlAscending, header:=Excel.XlYesNoGuess.xlYes)
             .ActiveWorkbook.Save()
             .Quit()
         End With

@@ -15,7 +15,7 @@ Public Class splits
     Friend Sbw31122006 As Double
 
     Private Sub bereken()
-        splitsperc = Val(TXTsplits.Text)
+        splitsperc = Val(Replace(TXTsplits.Text, ",", "."))
         ' The percentage is rounded to two decimals only for display; the amounts use the
         ' unrounded value.
         Tsplitsact.Text = Math.Round(splitsperc, 2, MidpointRounding.AwayFromZero) & "% " & F_activa.adgv.Item(3, rij).Value.ToString
@@ -32,7 +32,7 @@ Public Class splits
     Private Sub BT_toevoegen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BT_toevoegen.Click
         ' Accepts only values strictly between 0 and 100, so neither part is empty. This is the
         ' same check as in BTsplits_Click; keep the two in step.
-        If Not IsNumeric(TXTsplits.Text) Or Val(TXTsplits.Text) <= 0 Or Val(TXTsplits.Text) >= 100 Then
+        If Not IsNumeric(TXTsplits.Text) Or Val(Replace(TXTsplits.Text, ",", ".")) <= 0 Or Val(Replace(TXTsplits.Text, ",", ".")) >= 100 Then
             F_syrinex_dialog.Text = "Foutieve invoer"
             F_syrinex_dialog.label1.Text = "Geen of foutief percentage ingevoerd"
             F_syrinex_dialog.TS_annuleren.Visible = False
@@ -46,12 +46,13 @@ Public Class splits
         ' voegtoe and the note read the values set here.
         bereken()
         voegtoe()
+        If Me.DialogResult = Windows.Forms.DialogResult.Cancel Then Exit Sub
         Me.DialogResult = Windows.Forms.DialogResult.OK
         Me.Close()
     End Sub
 
     Private Sub BTsplits_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTsplits.Click
-        If Not IsNumeric(TXTsplits.Text) Or Val(TXTsplits.Text) <= 0 Or Val(TXTsplits.Text) >= 100 Then
+        If Not IsNumeric(TXTsplits.Text) Or Val(Replace(TXTsplits.Text, ",", ".")) <= 0 Or Val(Replace(TXTsplits.Text, ",", ".")) >= 100 Then
             F_syrinex_dialog.Text = "Foutieve invoer"
             F_syrinex_dialog.label1.Text = "Geen of foutief percentage ingevoerd"
             F_syrinex_dialog.TS_annuleren.Visible = False
@@ -210,12 +211,15 @@ Public Class splits
 
         F_activa.ActivaBindingSource.EndEdit()
 
-        ' An update failure is only shown in a message box; the original's amounts are still
-        ' lowered below.
+        ' On an update failure the new row is dropped and the dialog ends as Cancel, so the
+        ' original's amounts are not lowered.
         Try
             F_activa.ActivaTableAdapter.Update(LasDataSet.activa)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
+            LasDataSet.activa.RejectChanges()
+            Me.DialogResult = Windows.Forms.DialogResult.Cancel
+            Exit Sub
         End Try
         F_activa.LasDataSet.AcceptChanges()
 

@@ -11,6 +11,11 @@ Namespace Global.Microsoft.Office.Interop.Excel
         xlAscending = 1
     End Enum
 
+    Public Enum XlYesNoGuess
+        xlYes = 1
+        xlNo = 2
+    End Enum
+
     Public Class Application
         Private _visible As Boolean
         Friend venster As ExcelVenster
@@ -341,14 +346,18 @@ Namespace Global.Microsoft.Office.Interop.Excel
         Public Sub AutoFilter()
         End Sub
 
-        ''' <summary>Orders the rows of the range on Key1's column: numbers, then text, then blanks.</summary>
-        Public Sub Sort(Key1 As Object, Order1 As XlSortOrder)
+        ''' <summary>
+        ''' Orders the rows of the range on Key1's column: numbers, then text, then blanks. With Header
+        ''' xlYes the range's first row holds titles and stays in place.
+        ''' </summary>
+        Public Sub Sort(Key1 As Object, Order1 As XlSortOrder, Optional Header As XlYesNoGuess = XlYesNoGuess.xlNo)
             Dim sleutel = CType(Key1, Range).k1
+            Dim eerste = If(Header = XlYesNoGuess.xlYes, r1 + 1, r1)
             If blad.cellen.Count = 0 Then Return
             Dim laatsteRij = Math.Min(r2, blad.cellen.Keys.Max(Function(p) p.Item1))
             Dim laatsteKolom = Math.Min(k2, blad.cellen.Keys.Max(Function(p) p.Item2))
             Dim rijen As New List(Of Object())
-            For r = r1 To laatsteRij
+            For r = eerste To laatsteRij
                 Dim rij(laatsteKolom - k1) As Object
                 For k = k1 To laatsteKolom
                     rij(k - k1) = blad.Waarde(r, k)
@@ -368,7 +377,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
                              End Function)
             For i = 0 To gesorteerd.Count - 1
                 For k = k1 To laatsteKolom
-                    blad.Zet(r1 + i, k, gesorteerd(i).rij(k - k1))
+                    blad.Zet(eerste + i, k, gesorteerd(i).rij(k - k1))
                 Next
             Next
         End Sub
